@@ -303,7 +303,7 @@ Namespace MelleLio.WsHelpDesk.Proxy
         ''' The transaction object is placed in the request as it is. The Integer result is returned
         ''' without interpretation.
         ''' </summary>
-        Public Function GetForgotPwdAttempt(ByVal LoginName As String, ByVal iCount As Integer, ByVal Transaction As System.Data.Common.DbTransaction) As Integer
+        Public Function GetForgotPwdAttempt(ByVal LoginName As String, ByVal iCount As Integer, ByVal Transaction As DbTransaction) As Integer
             Dim inValue As GetForgotPwdAttemptRequest = New GetForgotPwdAttemptRequest()
             inValue.LoginName = LoginName
             inValue.iCount = iCount
