@@ -211,15 +211,14 @@ Namespace Pelravia.Bank.BusinessLogicLayer
         End Function
 
         ''' <summary>
-        ''' True when at least one row has this id. This check goes through LCApplicationDalc and
-        ''' the LCApplication model, not hd_lc_application.
+        ''' True when at least one row has this id.
         ''' </summary>
         Public Shared Function CheckLCApplicationNo(ByVal lcApplicationId As Integer) As Boolean
             Try
-                Dim lcApplicationList As List(Of Pelravia.Bank.Model.LCApplication)
+                Dim lcApplicationList As List(Of hd_lc_application)
 
                 ' The id is an Integer, so it is formatted into the filter without quotes.
-                lcApplicationList = LCApplicationDalc.Retrieve(String.Format(" LCApplicationId = {0}", lcApplicationId))
+                lcApplicationList = hd_lc_applicationDalc.Retrieve(String.Format(" LCApplicationId = {0}", lcApplicationId))
                 If lcApplicationList.Count > 0 Then
                     Return True
                 End If

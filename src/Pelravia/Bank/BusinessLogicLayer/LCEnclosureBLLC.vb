@@ -77,7 +77,7 @@ Namespace Pelravia.Bank.BusinessLogicLayer
         ''' <param name="transaction"></param>
         Public Sub UpdateLCEnclosure(ByVal lcApplicationId As Integer, ByVal transaction As System.Data.Common.DbTransaction)
             Try
-                Bank.DataAccessLayer.LCEnclosureDalc.Update(LCEnclosure, String.Format(" LCApplicationId = {0}", lcApplicationId), transaction)
+                Bank.DataAccessLayer.hd_lc_EnclosureDalc.Update(LCEnclosure, String.Format(" LCApplicationId = {0}", lcApplicationId), transaction)
             Catch ex As Exception
                 Throw ex
             End Try
@@ -112,12 +112,12 @@ Namespace Pelravia.Bank.BusinessLogicLayer
 
 #Region "Properties"
 
-        Private _LCEnclosure As New Model.LCEnclosure
-        Public Property LCEnclosure() As Model.LCEnclosure
+        Private _LCEnclosure As New Model.hd_lc_Enclosure
+        Public Property LCEnclosure() As Model.hd_lc_Enclosure
             Get
                 Return Me._LCEnclosure
             End Get
-            Set(ByVal value As Model.LCEnclosure)
+            Set(ByVal value As Model.hd_lc_Enclosure)
                 Me._LCEnclosure = value
             End Set
         End Property

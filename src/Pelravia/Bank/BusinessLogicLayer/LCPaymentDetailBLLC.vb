@@ -79,7 +79,7 @@ Namespace Pelravia.Bank.BusinessLogicLayer
         ''' <param name="transaction"></param>
         Public Sub UpdateLCPaymentDetail(ByVal lcApplicationId As Integer, ByVal transaction As System.Data.Common.DbTransaction)
             Try
-                Bank.DataAccessLayer.LCPaymentDetailDalc.Update(LCPaymentDetail, String.Format(" LCApplicationId = {0}", lcApplicationId), transaction)
+                Bank.DataAccessLayer.hd_lc_PaymentDetailDalc.Update(LCPaymentDetail, String.Format(" LCApplicationId = {0}", lcApplicationId), transaction)
             Catch ex As Exception
                 Throw ex
             End Try
@@ -114,12 +114,12 @@ Namespace Pelravia.Bank.BusinessLogicLayer
 
 #Region "Properties"
 
-        Private _LCPaymentDetail As New Model.LCPaymentDetail
-        Public Property LCPaymentDetail() As Model.LCPaymentDetail
+        Private _LCPaymentDetail As New Model.hd_lc_PaymentDetail
+        Public Property LCPaymentDetail() As Model.hd_lc_PaymentDetail
             Get
                 Return Me._LCPaymentDetail
             End Get
-            Set(ByVal value As Model.LCPaymentDetail)
+            Set(ByVal value As Model.hd_lc_PaymentDetail)
                 Me._LCPaymentDetail = value
             End Set
         End Property

@@ -1,0 +1,40 @@
+# Sourced by test.sh and start.sh: installs the Debian packages they miss and starts and stops
+# the services on 127.0.0.1.
+sudo=; [ "$(id -u)" -eq 0 ] || sudo=sudo
+
+# install_missing CHECK:PACKAGE ...: installs PACKAGE when the file or command CHECK is missing.
+install_missing() {
+  local missing=() pair check
+  for pair in "$@"; do
+    check=${pair%%:*}
+    command -v "$check" >/dev/null || [ -e "$check" ] || missing+=("${pair#*:}")
+  done
+  if [ ${#missing[@]} -gt 0 ]; then
+    $sudo apt-get update && $sudo env DEBIAN_FRONTEND=noninteractive apt-get install -y "${missing[@]}"
+  fi
+}
+
+as_postgres() { if [ "$(id -u)" -eq 0 ]; then runuser -u postgres -- "$@"; else sudo -u postgres "$@"; fi; }
+pg_bin() { ls -d /usr/lib/postgresql/*/bin | sort -V | tail -n 1; }
+
+# start_db DIR CONFIG: a private PostgreSQL cluster in DIR on the port and database that the
+# connection string of CONFIG names; created and loaded from schema.sql when DIR is new.
+start_db() {
+  db_dir=$1
+  db_port=$(grep -oE 'Port=[0-9]+' "$2" | head -n 1 | cut -d= -f2)
+  local name; name=$(grep -oE 'Database=[A-Za-z0-9_]+' "$2" | head -n 1 | cut -d= -f2)
+  local new=
+  if [ ! -f "$db_dir/PG_VERSION" ]; then
+    mkdir -p "$db_dir" && $sudo chown postgres "$db_dir" && chmod 700 "$db_dir"
+    as_postgres "$(pg_bin)/initdb" -D "$db_dir" -U postgres --auth=trust >/dev/null
+    new=1
+  fi
+  as_postgres "$(pg_bin)/pg_ctl" -D "$db_dir" -l "$db_dir/server.log" -w \
+    -o "-c listen_addresses=127.0.0.1 -p $db_port -k $db_dir" start >/dev/null
+  if [ -n "$new" ]; then
+    psql -q -h 127.0.0.1 -p "$db_port" -U postgres -c "CREATE DATABASE $name"
+    psql -q -h 127.0.0.1 -p "$db_port" -U postgres -d "$name" -v ON_ERROR_STOP=1 -f src/App_Data/schema.sql
+  fi
+}
+
+stop_db() { [ -z "${db_dir:-}" ] || as_postgres "$(pg_bin)/pg_ctl" -D "$db_dir" -m fast -w stop >/dev/null || true; }
