@@ -1,14 +1,19 @@
 #!/usr/bin/env bash
 # Builds every project and runs the VB xunit tests under Mono, against a private PostgreSQL
-# cluster made for this run; installs what is missing first.
+# cluster and a copy of the web root served as ./start.sh serves it (same ports: stop the site
+# first); installs what is missing first.
 set -euo pipefail
 cd "$(dirname "$0")"
 . scripts/services.sh
-install_missing mono:mono-complete /usr/lib/postgresql:postgresql
+install_missing mono:mono-complete fastcgi-mono-server4:mono-fastcgi-server4 /usr/sbin/nginx:nginx-light \
+  /usr/lib/postgresql:postgresql curl:curl
 dotnet build tests/App.Tests.vbproj -nologo -v q
-trap 'stop_db; rm -rf "$run"' EXIT
+trap 'stop_site; stop_db; rm -rf "$run"' EXIT
 run=$(mktemp -d) && chmod 755 "$run"
 start_db "$run/pgdata" tests/App.config
+psql -q -h 127.0.0.1 -p "$db_port" -U postgres -d bank -v ON_ERROR_STOP=1 -f tests/Site/seed.sql
+cp -r src "$run/www" && cp tests/Site/*.aspx "$run/www/" && cp tests/bin/*.dll "$run/www/bin/"
+start_site "$run/www" "$run"
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 mono "$runner" tests/bin/App.Tests.dll | tee "$run/out" || true
 summary=$(grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' "$run/out" || true)

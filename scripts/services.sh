@@ -38,3 +38,29 @@ start_db() {
 }
 
 stop_db() { [ -z "${db_dir:-}" ] || as_postgres "$(pg_bin)/pg_ctl" -D "$db_dir" -m fast -w stop >/dev/null || true; }
+
+# start_site ROOT RUN: fastcgi-mono-server4 on 127.0.0.1:9000 serving the web root ROOT, behind
+# nginx on http://127.0.0.1:8080/; logs and nginx's temp paths under RUN, and RUN/www the root.
+start_site() {
+  local root=$1 run=$2
+  mkdir -p "$run/nginx-temp"
+  [ "$root" -ef "$run/www" ] || ln -sfn "$root" "$run/www"
+  MONO_IOMAP=all fastcgi-mono-server4 /applications=/:"$root"/ /socket=tcp:127.0.0.1:9000 >"$run/fastcgi.log" 2>&1 &
+  site_pids=$!
+  /usr/sbin/nginx -p "$run" -c "$PWD/scripts/nginx.conf" -g 'daemon off;' &
+  site_pids="$site_pids $!"
+  wait_for http://127.0.0.1:8080/UserControls/MessageBox.aspx
+}
+
+# wait_for URL: waits until URL answers, for two minutes at the most.
+wait_for() {
+  local i
+  for i in $(seq 120); do
+    curl -s -o /dev/null "$1" && return 0
+    sleep 1
+  done
+  echo "no answer from $1" >&2
+  return 1
+}
+
+stop_site() { [ -z "${site_pids:-}" ] || kill $site_pids 2>/dev/null || true; }

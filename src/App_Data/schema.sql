@@ -96,3 +96,11 @@ CREATE TABLE hd_lc_PaymentDetail (
     LastModifyBy integer,
     LastModifiedOn timestamp
 );
+
+CREATE TABLE sys_Messages (
+    MessageId serial PRIMARY KEY,
+    ClassName varchar(100),
+    MessageName varchar(200),
+    MessageNumber integer,
+    MessageText varchar(1000)
+);

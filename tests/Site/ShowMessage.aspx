@@ -1,0 +1,2 @@
+<%@ Page MasterPageFile="~/Site.master" Inherits="ShowMessagePage" %>
+<asp:Content ContentPlaceHolderID="MainContent" runat="server" />

@@ -1,0 +1,47 @@
+Imports System.Web.UI
+Imports Pelravia.UserControls
+
+''' <summary>
+''' Pages that the tests put into the copy of the web root they serve; each calls the project's
+''' code as a page of the site does, with what the query gives.
+''' </summary>
+Public Class MessagesPage
+    Inherits Page
+
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        MyBase.OnLoad(e)
+        If Request.QueryString("exception") IsNot Nothing Then
+            Response.Write(ApplicationHelper.GetMessage(New Exception(Request.QueryString("exception"))))
+        Else
+            Dim number As Nullable(Of Integer) = Nothing
+            If Request.QueryString("number") IsNot Nothing Then number = CInt(Request.QueryString("number"))
+            Response.Write(ApplicationHelper.GetMessage(Request.QueryString("class"), Request.QueryString("name"), number))
+        End If
+    End Sub
+End Class
+
+Public Class ShowMessagePage
+    Inherits Page
+
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        MyBase.OnLoad(e)
+        Dim message As String = Request.QueryString("message")
+        If Request.QueryString("exception") IsNot Nothing Then
+            MessageBox.Show(message, New ApplicationException(Request.QueryString("exception")))
+        ElseIf Request.QueryString("type") IsNot Nothing Then
+            MessageBox.Show(message, CType(CInt(Request.QueryString("type")), MessageBox.eMessageType), Request.QueryString("details"))
+        Else
+            MessageBox.Show(message)
+        End If
+        If Request.QueryString("hide") IsNot Nothing Then MessageBox.DisplayNone()
+    End Sub
+End Class
+
+Public Class OtherMessagePage
+    Inherits Page
+
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        MyBase.OnLoad(e)
+        MessageBox.Show(Request.QueryString("message"), True, CType(CInt(Request.QueryString("type")), MessageBox.eMessageType))
+    End Sub
+End Class
