@@ -1,16 +1,19 @@
 #!/usr/bin/env bash
 # Builds and starts the whole site on http://127.0.0.1:8080/: PostgreSQL (kept in run/pgdata),
-# fastcgi-mono-server4 and nginx; runs until interrupted, then stops what it started.
+# the help-desk stand-in, fastcgi-mono-server4 and nginx; runs until interrupted, then stops what
+# it started.
 set -euo pipefail
 cd "$(dirname "$0")"
 . scripts/services.sh
 install_missing mono:mono-complete fastcgi-mono-server4:mono-fastcgi-server4 /usr/sbin/nginx:nginx-light \
   /usr/lib/postgresql:postgresql curl:curl
 dotnet build src/App.vbproj -nologo -v q
-trap 'stop_site; stop_db' EXIT
+dotnet build stubs/WsHelpDesk/WsHelpDesk.vbproj -nologo -v q
+trap 'stop_site; stop_helpdesk; stop_db' EXIT
 trap 'exit 0' INT TERM
 mkdir -p run
 start_db "$PWD/run/pgdata" src/Web.config
+start_helpdesk "$PWD/run"
 start_site "$PWD/src" "$PWD/run"
 echo "The site runs on http://127.0.0.1:8080/ (Ctrl+C stops it)."
 wait

@@ -8,14 +8,16 @@ cd "$(dirname "$0")"
 install_missing mono:mono-complete fastcgi-mono-server4:mono-fastcgi-server4 /usr/sbin/nginx:nginx-light \
   /usr/lib/postgresql:postgresql curl:curl
 dotnet build tests/App.Tests.vbproj -nologo -v q
-trap 'stop_site; stop_db; rm -rf "$run"' EXIT
+dotnet build stubs/WsHelpDesk/WsHelpDesk.vbproj -nologo -v q
+trap 'stop_site; stop_helpdesk; stop_db; rm -rf "$run"' EXIT
 run=$(mktemp -d) && chmod 755 "$run"
 start_db "$run/pgdata" tests/App.config
 psql -q -h 127.0.0.1 -p "$db_port" -U postgres -d bank -v ON_ERROR_STOP=1 -f tests/Site/seed.sql
 cp -r src "$run/www" && cp tests/Site/*.aspx "$run/www/" && cp tests/bin/*.dll "$run/www/bin/"
+start_helpdesk "$run"
 start_site "$run/www" "$run"
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
-mono "$runner" tests/bin/App.Tests.dll | tee "$run/out" || true
+TEST_RUN_DIR=$run mono "$runner" tests/bin/App.Tests.dll | tee "$run/out" || true
 summary=$(grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' "$run/out" || true)
 [ -n "$summary" ] || { echo "0 passed, 1 failed (the test run did not finish)"; exit 1; }
 set -- $(echo "$summary" | grep -oE '[0-9]+')

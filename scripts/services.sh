@@ -64,3 +64,13 @@ wait_for() {
 }
 
 stop_site() { [ -z "${site_pids:-}" ] || kill $site_pids 2>/dev/null || true; }
+
+# start_helpdesk RUN: the help-desk stand-in (stubs/WsHelpDesk) on 127.0.0.1:8790, working in RUN:
+# its outbox and its log of the calls it answers (helpdesk.log) are there.
+start_helpdesk() {
+  (cd "$1" && exec mono "$OLDPWD/stubs/WsHelpDesk/bin/WsHelpDesk.exe" >helpdesk.log 2>&1) &
+  helpdesk_pid=$!
+  wait_for http://127.0.0.1:8790/FundTransfer
+}
+
+stop_helpdesk() { [ -z "${helpdesk_pid:-}" ] || kill "$helpdesk_pid" 2>/dev/null || true; }

@@ -45,3 +45,19 @@ Public Class OtherMessagePage
         MessageBox.Show(Request.QueryString("message"), True, CType(CInt(Request.QueryString("type")), MessageBox.eMessageType))
     End Sub
 End Class
+
+Public Class OtpPage
+    Inherits Page
+
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        MyBase.OnLoad(e)
+        If Request.QueryString("user") IsNot Nothing Then
+            Pelravia.Bank.SessionHelper.User = New Pelravia.Bank.BussinessUser With {.LoginName = Request.QueryString("user")}
+        End If
+        Try
+            Response.Write(BizGlobalModule.ValidateOTP(Request.QueryString("client"), Request.QueryString("otp"), 1, Request.QueryString("profile"), "", Request, "", Session.SessionID))
+        Catch ex As ApplicationException
+            Response.Write(ex.Message)
+        End Try
+    End Sub
+End Class
