@@ -13,4 +13,9 @@ Namespace CrystalDecisions.Shared
         PaperLegal = 5
         PaperA4 = 9
     End Enum
+
+    Public Enum ExportFormatType
+        NoFormat = 0
+        PortableDocFormat = 5
+    End Enum
 End Namespace

@@ -61,3 +61,45 @@ Public Class OtpPage
         End Try
     End Sub
 End Class
+
+Public Module Reports
+    Public Function Applications() As DataSet
+        Dim table As New DataTable("Applications")
+        table.Columns.Add("Reference", GetType(String))
+        table.Columns.Add("Amount", GetType(Integer))
+        table.Rows.Add("LC-1", 1500)
+        table.Rows.Add("LC-2", 2750)
+        Dim data As New DataSet()
+        data.Tables.Add(table)
+        Return data
+    End Function
+End Module
+
+Public Class DownloadReportPage
+    Inherits Page
+
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        MyBase.OnLoad(e)
+        BizGlobalModule.DownLoadPDF(Applications(), "LC register", "Reports/LCRegister.rpt")
+    End Sub
+End Class
+
+Public Class ReportSourcePage
+    Inherits Page
+
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        MyBase.OnLoad(e)
+        With Pelravia.Bank.SessionHelper.ReportAttributes
+            .ReportParameter.Clear()
+            .ReportSource = New ReportDocument()
+            .ReportSource.Load(Server.MapPath("~/Reports/Statement.rpt"))
+            .ReportSource.SetDataSource(Applications())
+            .ReportSource.SetParameterValue("Branch", "Main")
+            .ReportSource.SetParameterValue("Currency", "USD", "Totals")
+            .ReportSource.PrintOptions.PaperOrientation = CrystalDecisions.Shared.PaperOrientation.Landscape
+            .ConfigureHeader("Account statement", "222")
+            .ReportTitle = "Statement"
+        End With
+        Response.Redirect("CrystalViewer.aspx?format=5&exportOption=Export")
+    End Sub
+End Class

@@ -1,0 +1,2 @@
+<%@ Page MasterPageFile="~/Site.master" Inherits="DownloadReportPage" %>
+<asp:Content ContentPlaceHolderID="MainContent" runat="server" />
