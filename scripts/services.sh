@@ -45,7 +45,7 @@ start_site() {
   local root=$1 run=$2
   mkdir -p "$run/nginx-temp"
   [ "$root" -ef "$run/www" ] || ln -sfn "$root" "$run/www"
-  MONO_IOMAP=all fastcgi-mono-server4 /applications=/:"$root"/ /socket=tcp:127.0.0.1:9000 >"$run/fastcgi.log" 2>&1 &
+  fastcgi-mono-server4 /applications=/:"$root"/ /socket=tcp:127.0.0.1:9000 >"$run/fastcgi.log" 2>&1 &
   site_pids=$!
   /usr/sbin/nginx -p "$run" -c "$PWD/scripts/nginx.conf" -g 'daemon off;' &
   site_pids="$site_pids $!"
