@@ -70,7 +70,7 @@ stop_site() { [ -z "${site_pids:-}" ] || kill $site_pids 2>/dev/null || true; }
 start_helpdesk() {
   (cd "$1" && exec mono "$OLDPWD/stubs/WsHelpDesk/bin/WsHelpDesk.exe" >helpdesk.log 2>&1) &
   helpdesk_pid=$!
-  wait_for http://127.0.0.1:8790/FundTransfer
+  wait_for http://127.0.0.1:8790/
 }
 
 stop_helpdesk() { [ -z "${helpdesk_pid:-}" ] || kill "$helpdesk_pid" 2>/dev/null || true; }

@@ -1,17 +1,29 @@
-' Stand-in for the bank's help-desk authentication and fund-transfer services (a sign-in service
-' that can't be had here): it serves only the three operations that the project calls, under the
-' contract names, namespace, actions and message classes of the project's clients.
-Imports System.Configuration
-Imports System.IO
+' Stand-in for the bank's help-desk services (a sign-in and banking back end that can't be had
+' here): it serves the three operations that the project calls, under the contract names,
+' namespace, actions and message classes of the project's clients, and gives every other operation
+' of the seven contracts a plain answer.
+
+''' <summary>
+''' The operations that the stand-in does not serve: any action that no other operation takes.
+''' </summary>
+<ServiceContract(Name:="IUnserved", Namespace:="http://tempuri.org/")>
+Public Interface IUnserved
+    <OperationContract(Action:="*", ReplyAction:="*")>
+    Function Unserved(ByVal request As Channels.Message) As Channels.Message
+End Interface
 
 <ServiceContract(Name:="IAuthentication", Namespace:="http://tempuri.org/")>
 Public Interface IAuthentication
+    Inherits IUnserved
+
     <OperationContract(Action:="http://tempuri.org/IAuthentication/LoginDetailsMedia", ReplyAction:="http://tempuri.org/IAuthentication/LoginDetailsMediaResponse"), XmlSerializerFormat()>
     Function LoginDetailsMedia(ByVal request As LoginDetailsMediaRequest) As LoginDetailsMediaResponse
 End Interface
 
 <ServiceContract(Name:="IFundTransfer", Namespace:="http://tempuri.org/")>
 Public Interface IFundTransfer
+    Inherits IUnserved
+
     <OperationContract(Action:="http://tempuri.org/IFundTransfer/SendOTP", ReplyAction:="http://tempuri.org/IFundTransfer/SendOTPResponse"), XmlSerializerFormat()>
     Function SendOTP(ByVal request As SendOTPRequest) As SendOTPResponse
 
@@ -25,7 +37,7 @@ End Interface
 ''' </summary>
 <ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, ConcurrencyMode:=ConcurrencyMode.Single)>
 Public Class HelpDeskService
-    Implements IAuthentication, IFundTransfer
+    Implements IAuthentication, IFundTransfer, IUnserved
 
     Private ReadOnly _sent As New Dictionary(Of String, String)
     Private ReadOnly _random As New Security.Cryptography.RNGCryptoServiceProvider()
@@ -58,6 +70,18 @@ Public Class HelpDeskService
                           request.CustomerID, request.OTP, request.OTPMode, Mask(request.TranPassword), Mask(request.ProfilePassword),
                           request.UserName, request.sessionId, request.loginInfo, result)
         Return New ValidateOTPResponse(result)
+    End Function
+
+    ''' <summary>
+    ''' Answers the operation's response element with no content, so that the client's call
+    ''' returns its empty result.
+    ''' </summary>
+    Public Function Unserved(ByVal request As Channels.Message) As Channels.Message Implements IUnserved.Unserved
+        Dim action As String = request.Headers.Action
+        Dim operation As String = action.Substring(action.LastIndexOf("/"c) + 1)
+        Console.WriteLine("{0}: answered empty ({1})", operation, action)
+        Dim body As String = String.Format("<{0}Response xmlns=""http://tempuri.org/"" />", operation)
+        Return Channels.Message.CreateMessage(request.Version, action & "Response", Xml.XmlReader.Create(New StringReader(body)))
     End Function
 
     Private Shared Function Mask(ByVal password As String) As String

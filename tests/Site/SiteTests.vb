@@ -55,4 +55,9 @@ Public Class SiteTests
         Assert.Contains(">Delete &quot;LC-7&quot;?</span>", dialog)
         Assert.Contains("value=""OK"" onclick=""window.returnValue = true;", dialog)
     End Sub
+
+    <Fact>
+    Public Sub ClientsOfUnservedOperationsGetAnEmptyAnswer()
+        Assert.Equal("True|True", FetchText("Clients.aspx"))
+    End Sub
 End Class

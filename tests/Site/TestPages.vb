@@ -103,3 +103,12 @@ Public Class ReportSourcePage
         Response.Redirect("CrystalViewer.aspx?format=5&exportOption=Export")
     End Sub
 End Class
+
+Public Class ClientsPage
+    Inherits Page
+
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        MyBase.OnLoad(e)
+        Response.Write(String.Format("{0}|{1}", New MelleLio.WsHelpDesk.Proxy.AppConfigClient().CheckConfiguration() Is Nothing, New MelleLio.WsHelpDesk.Proxy.AuthenticationClient().GetLoginPloicy() Is Nothing))
+    End Sub
+End Class
