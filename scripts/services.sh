@@ -14,7 +14,8 @@ install_missing() {
   fi
 }
 
-as_postgres() { if [ "$(id -u)" -eq 0 ]; then runuser -u postgres -- "$@"; else sudo -u postgres "$@"; fi; }
+# as_postgres CMD ...: runs CMD as user postgres, from / (it may not pass through the checkout).
+as_postgres() { (cd / && if [ "$(id -u)" -eq 0 ]; then runuser -u postgres -- "$@"; else sudo -u postgres "$@"; fi); }
 pg_bin() { ls -d /usr/lib/postgresql/*/bin | sort -V | tail -n 1; }
 
 # start_db DIR CONFIG: a private PostgreSQL cluster in DIR on the port and database that the
@@ -25,7 +26,7 @@ start_db() {
   local name; name=$(grep -oE 'Database=[A-Za-z0-9_]+' "$2" | head -n 1 | cut -d= -f2)
   local new=
   if [ ! -f "$db_dir/PG_VERSION" ]; then
-    mkdir -p "$db_dir" && $sudo chown postgres "$db_dir" && chmod 700 "$db_dir"
+    $sudo mkdir -p "$db_dir" && $sudo chown postgres "$db_dir" && $sudo chmod 700 "$db_dir"
     as_postgres "$(pg_bin)/initdb" -D "$db_dir" -U postgres --auth=trust >/dev/null
     new=1
   fi
@@ -41,13 +42,14 @@ stop_db() { [ -z "${db_dir:-}" ] || as_postgres "$(pg_bin)/pg_ctl" -D "$db_dir" 
 
 # start_site ROOT RUN: fastcgi-mono-server4 on 127.0.0.1:9000 serving the web root ROOT, behind
 # nginx on http://127.0.0.1:8080/; logs and nginx's temp paths under RUN, and RUN/www the root.
+# nginx's workers run as the user who starts it, so that they reach RUN.
 start_site() {
   local root=$1 run=$2
   mkdir -p "$run/nginx-temp"
   [ "$root" -ef "$run/www" ] || ln -sfn "$root" "$run/www"
   fastcgi-mono-server4 /applications=/:"$root"/ /socket=tcp:127.0.0.1:9000 >"$run/fastcgi.log" 2>&1 &
   site_pids=$!
-  /usr/sbin/nginx -p "$run" -c "$PWD/scripts/nginx.conf" -g 'daemon off;' &
+  /usr/sbin/nginx -p "$run" -c "$PWD/scripts/nginx.conf" -g "daemon off; user $(id -un);" &
   site_pids="$site_pids $!"
   wait_for http://127.0.0.1:8080/UserControls/MessageBox.aspx
 }
