@@ -70,8 +70,9 @@ Public Class BizGlobalModule
     ''' nobody is signed in.
     ''' </summary>
     Public Shared Function ValidateOTP(ByVal ClientID As String, ByVal OTP As String, ByVal OTPMode As Integer, ByVal ProfilePassword As String, ByVal TransactionPassword As String, ByRef Request As Web.HttpRequest, ByVal userName As String, ByVal SessionID As String) As Boolean
+        Dim fndObj As FundTransferClient = Nothing
         Try
-            Dim fndObj As New FundTransferClient
+            fndObj = New FundTransferClient
             Dim builder As New StringBuilder
             ' Request details are collected only when either password is given; for a bare OTP
             ' check an empty string is sent instead.
@@ -86,7 +87,7 @@ Public Class BizGlobalModule
                 For i As Integer = 0 To Request.ServerVariables.AllKeys.GetUpperBound(0)
                     If headers.Contains(Request.ServerVariables.AllKeys(i)) = False Then
                         If Not String.IsNullOrEmpty(Request.ServerVariables(i)) AndAlso Not String.IsNullOrEmpty(Request.ServerVariables(i)) Then
-                            builder.AppendFormat("<{0}>{1}</{0}>", Request.ServerVariables.AllKeys(i), Request.ServerVariables(i))
+                            builder.AppendFormat("<{0}>{1}</{0}>", Request.ServerVariables.AllKeys(i), System.Security.SecurityElement.Escape(Request.ServerVariables(i)))
                         End If
                     End If
                 Next
@@ -114,6 +115,7 @@ Public Class BizGlobalModule
                 End If
             End If
         Catch ex As Exception
+            If fndObj IsNot Nothing Then fndObj.Abort()
             Throw New ApplicationException(ex.Message)
         End Try
 
@@ -140,6 +142,7 @@ Public Class BizGlobalModule
                     Dim br As New BinaryReader(fs)
                     Dim bytes As Byte() = New Byte(fs.Length - 1) {}
                     bytes = br.ReadBytes(Convert.ToInt32(br.BaseStream.Length))
+                    br.Close()
                     ' Only the first row carries the image.
                     ReportDs.Tables(0).Rows(0)("Logo") = bytes
                 End If
@@ -151,6 +154,7 @@ Public Class BizGlobalModule
                     Dim br As New BinaryReader(fs)
                     Dim bytes As Byte() = New Byte(fs.Length - 1) {}
                     bytes = br.ReadBytes(Convert.ToInt32(br.BaseStream.Length))
+                    br.Close()
                     ReportDs.Tables(0).Rows(0)("WaterMark") = bytes
                 End If
                 .DataSet = ReportDs

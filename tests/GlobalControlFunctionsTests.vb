@@ -18,7 +18,10 @@ Public Class GlobalControlFunctionsTests
 
     <Fact>
     Public Sub ReturnValidQueryWrapsTheQueryWithTheWhereCondition()
-        Assert.Equal("Select * from (select accountid from b_Account ) a Where accountid > 1  order by accountid", functions.ReturnValidQuery("select accountid from b_Account order by accountid", "where", "accountid > 1"))
+        Assert.Equal("Select * from (select accountid from b_Account ) a Where accountid > 1 order by accountid", functions.ReturnValidQuery("select accountid from b_Account order by accountid", "where", "accountid > 1"))
+        Dim grouped As String = functions.ReturnValidQuery("select clientid, count(*) as n from b_Account group by clientid order by clientid", "where", "n > 0")
+        Assert.Equal("Select * from (select clientid, count(*) as n from b_Account group by clientid) a Where n > 0 order by clientid", grouped)
+        Call New Pelravia.Practices.EnterpriseLibrary.Data.Database(Pelravia.Practices.EnterpriseLibrary.Data.ConfigManager.ConnectionStringName).ExecuteDataSet(CommandType.Text, grouped)
     End Sub
 
     <Fact>

@@ -1,9 +1,13 @@
 Imports Pelravia.Bank.BusinessLogicLayer
 
 Public Class LCApplicationTests
+    Private Shared Function Save(ByVal referenceNo As String, ByVal transaction As Common.DbTransaction) As Integer
+        Return LCApplicationBLLC.SaveLCApplication(referenceNo, "Applicant", "A1", "A2", "A3", "Beneficiary", "B1", "B2", "B3", 1500.5D, "Steel", 12.5D, 120, #3/31/2027#, 90, Nothing, "Sea", Nothing, "Consignee", "Ultimate", Nothing, "Remarks", 7, #12/15/2026#, 2, "Hamburg", "Import LC", "USD", "Hamburg", "Karachi", #2/28/2027#, Nothing, "Hamburg", "Karachi", "PA-1", "FA-1", 1, "Steel coils", "Bank street", "Bank name", 1, 0, "FOB", transaction)
+    End Function
+
     Private Shared Function Save(ByVal referenceNo As String) As Integer
         Dim id As Integer
-        InTransaction(Sub(transaction) id = LCApplicationBLLC.SaveLCApplication(referenceNo, "Applicant", "A1", "A2", "A3", "Beneficiary", "B1", "B2", "B3", 1500.5D, "Steel", 12.5D, 120, #3/31/2027#, 90, Nothing, "Sea", Nothing, "Consignee", "Ultimate", Nothing, "Remarks", 7, #12/15/2026#, 2, "Hamburg", "Import LC", "USD", "Hamburg", "Karachi", #2/28/2027#, Nothing, "Hamburg", "Karachi", "PA-1", "FA-1", 1, "Steel coils", "Bank street", "Bank name", 1, 0, "FOB", transaction))
+        InTransaction(Sub(transaction) id = Save(referenceNo, transaction))
         Return id
     End Function
 
@@ -32,6 +36,8 @@ Public Class LCApplicationTests
             Assert.Equal("Bank street", .BeneficiaryBankAddress)
             Assert.False(.PassFlag)
             Assert.Equal(1, .LcStatus)
+            Assert.Equal(7, .CreatedBy)
+            Assert.Equal(7, .EnteredBy)
         End With
     End Sub
 
@@ -72,6 +78,10 @@ Public Class LCApplicationTests
                           Assert.False(LCApplicationBLLC.CheckDuplicateRefNo(reference, id, transaction))
                           Assert.True(LCApplicationBLLC.CheckDuplicateRefNo(reference, id + 1000, transaction))
                           Assert.False(LCApplicationBLLC.CheckDuplicateRefNo(NewReference(), Nothing, transaction))
+                          Dim unsaved As String = NewReference()
+                          Save(unsaved, transaction)
+                          Assert.True(LCApplicationBLLC.CheckDuplicateRefNo(unsaved, Nothing, transaction))
+                          Assert.True(LCApplicationBLLC.CheckDuplicateRefNo(unsaved, id, transaction))
                       End Sub)
     End Sub
 End Class

@@ -43,6 +43,7 @@ Public Class OtpTests
         Dim received As String = File.ReadAllLines(RunFile("helpdesk.log")).Last(Function(l) l.StartsWith("ValidateOTP: customer=4103 "))
         Assert.Contains(" user=teller1 ", received)
         Assert.Matches(" loginInfo=<loginInfo><Mac></Mac>.*<SERVER_NAME>127.0.0.1</SERVER_NAME>.*</loginInfo> ", received)
+        Assert.Equal("client=4103&otp=123&profile=secret&user=teller1", Xml.Linq.XElement.Parse(Regex.Match(received, "<loginInfo>.*</loginInfo>").Value).Element("QUERY_STRING").Value)
         Assert.DoesNotContain("<ALL_HTTP>", received)
         Assert.DoesNotContain("<HTTP_ACCEPT>", received)
 

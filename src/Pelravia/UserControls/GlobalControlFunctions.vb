@@ -59,7 +59,7 @@ Namespace Pelravia.UserControls
                 End If
 
                 If Not String.IsNullOrEmpty(whereCondition) Then
-                    Return "Select * from (" & query & ") a Where " & whereCondition & " " & groupby & " " & orderby
+                    Return "Select * from (" & query & groupby & ") a Where " & whereCondition & " " & orderby
                 Else
                     query = query & " " & clausetype & " 1=2 "
 

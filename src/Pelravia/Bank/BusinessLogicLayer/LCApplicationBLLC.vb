@@ -74,13 +74,13 @@ Namespace Pelravia.Bank.BusinessLogicLayer
                     .UltimateConsignee = ultimateConsignee
                     .ConfirmationCharges = confirmationCharges
                     .Remarks = remarks
-                    .CreatedBy = 1
+                    .CreatedBy = createdBy
                     .CreatedOn = Now()
                     ' Every new application is stored with PassFlag False and LcStatus 1, whatever
                     ' the caller passes.
                     .PassFlag = False
                     .LCDate = lcDate
-                    .EnteredBy = 1
+                    .EnteredBy = createdBy
                     .LcTypeId = lctypeid
                     .PlaceOfExpiry = PlaceOfExpiry
                     .LcDescription = LcDescription
@@ -193,9 +193,9 @@ Namespace Pelravia.Bank.BusinessLogicLayer
                 ' With an id, that application's own row is left out, so re-saving an application
                 ' with its unchanged number is not counted as a duplicate.
                 If (lcApplicationId.HasValue) Then
-                    lcApplicationList = hd_lc_applicationDalc.Retrieve(String.Format(" LCReferenceNo='{0}' and LCApplicationId<>{1}", safeReferenceNo, lcApplicationId))
+                    lcApplicationList = hd_lc_applicationDalc.Retrieve(String.Format(" LCReferenceNo='{0}' and LCApplicationId<>{1}", safeReferenceNo, lcApplicationId), transaction)
                 Else
-                    lcApplicationList = hd_lc_applicationDalc.Retrieve(String.Format(" LCReferenceNo='{0}'", safeReferenceNo, transaction))
+                    lcApplicationList = hd_lc_applicationDalc.Retrieve(String.Format(" LCReferenceNo='{0}'", safeReferenceNo), transaction)
                 End If
 
 

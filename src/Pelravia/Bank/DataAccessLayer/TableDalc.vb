@@ -21,6 +21,11 @@ Namespace Pelravia.Bank.DataAccessLayer
             Return Read(database, database.GetSqlStringCommand("SELECT * FROM " & TableName & Where(filter)))
         End Function
 
+        Public Shared Function Retrieve(ByVal filter As String, ByVal transaction As Common.DbTransaction) As List(Of T)
+            Dim database As New Database(ConfigManager.ConnectionStringName)
+            Return Read(database, database.GetSqlStringCommand("SELECT * FROM " & TableName & Where(filter)), transaction)
+        End Function
+
         Public Shared Function RetrieveByKey(ByVal id As Object) As T
             Dim database As New Database(ConfigManager.ConnectionStringName)
             Dim command As Common.DbCommand = database.GetSqlStringCommand("SELECT * FROM " & TableName & " WHERE " & KeyColumn.Name & " = @key")
@@ -90,8 +95,8 @@ Namespace Pelravia.Bank.DataAccessLayer
         ''' <summary>
         ''' Columns map to properties by name without regard to case; NULL becomes Nothing.
         ''' </summary>
-        Private Shared Function Read(ByVal database As Database, ByVal command As Common.DbCommand) As List(Of T)
-            Dim table As DataTable = database.ExecuteDataSet(command, Nothing).Tables(0)
+        Private Shared Function Read(ByVal database As Database, ByVal command As Common.DbCommand, Optional ByVal transaction As Common.DbTransaction = Nothing) As List(Of T)
+            Dim table As DataTable = database.ExecuteDataSet(command, transaction).Tables(0)
             Dim list As New List(Of T)
             For Each row As DataRow In table.Rows
                 Dim model As New T
