@@ -49,17 +49,21 @@ Public Class BizGlobalModule
     ''' message, so the inner exception and stack trace are lost.
     ''' </summary>
     Public Shared Function SendOTP(ByVal ClientID As Integer, ByVal OTPMode As String, Optional ByVal Media As Integer = 0) As String
+        Dim ws As AuthenticationClient = Nothing
+        Dim ws1 As FundTransferClient = Nothing
         Try
             If Media = 0 Then
-                Dim ws As New AuthenticationClient
+                ws = New AuthenticationClient
                 Media = ws.LoginDetailsMedia
                 ws.Close()
             End If
-            Dim ws1 As New FundTransferClient
+            ws1 = New FundTransferClient
             Dim Result As String = ws1.SendOTP(ClientID, OTPMode, Media)
             ws1.Close()
             Return Result
         Catch ex As Exception
+            If ws IsNot Nothing Then ws.Abort()
+            If ws1 IsNot Nothing Then ws1.Abort()
             Throw New ApplicationException(ex.Message)
         End Try
     End Function
