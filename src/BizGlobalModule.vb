@@ -90,7 +90,7 @@ Public Class BizGlobalModule
                 headers.AddRange(New String() {"ALL_RAW", "ALL_HTTP", "HTTP_ACCEPT"})
                 For i As Integer = 0 To Request.ServerVariables.AllKeys.GetUpperBound(0)
                     If headers.Contains(Request.ServerVariables.AllKeys(i)) = False Then
-                        If Not String.IsNullOrEmpty(Request.ServerVariables(i)) AndAlso Not String.IsNullOrEmpty(Request.ServerVariables(i)) Then
+                        If Not String.IsNullOrEmpty(Request.ServerVariables(i)) Then
                             builder.AppendFormat("<{0}>{1}</{0}>", Request.ServerVariables.AllKeys(i), System.Security.SecurityElement.Escape(Request.ServerVariables(i)))
                         End If
                     End If
@@ -131,7 +131,6 @@ Public Class BizGlobalModule
     ''' the caller.
     ''' </summary>
     Public Shared Sub DownLoadPDF(ByRef ReportDs As DataSet, ByVal ReportTitle As String, ByVal ReportName As String, Optional ByVal ReportID As Integer = 0)
-        Dim strPath As String
         With SessionHelper.ReportAttributes
             Try
                 .ReportParameter.Clear()
@@ -144,8 +143,7 @@ Public Class BizGlobalModule
                     ReportDs.Tables(0).Columns.Add("Logo", Type.GetType("System.Byte[]"))
                     Dim fs As New FileStream(LogoAdd, FileMode.Open, FileAccess.Read)
                     Dim br As New BinaryReader(fs)
-                    Dim bytes As Byte() = New Byte(fs.Length - 1) {}
-                    bytes = br.ReadBytes(Convert.ToInt32(br.BaseStream.Length))
+                    Dim bytes As Byte() = br.ReadBytes(Convert.ToInt32(br.BaseStream.Length))
                     br.Close()
                     ' Only the first row carries the image.
                     ReportDs.Tables(0).Rows(0)("Logo") = bytes
@@ -156,18 +154,16 @@ Public Class BizGlobalModule
                     ReportDs.Tables(0).Columns.Add("WaterMark", Type.GetType("System.Byte[]"))
                     Dim fs As New FileStream(WaterMark, FileMode.Open, FileAccess.Read)
                     Dim br As New BinaryReader(fs)
-                    Dim bytes As Byte() = New Byte(fs.Length - 1) {}
-                    bytes = br.ReadBytes(Convert.ToInt32(br.BaseStream.Length))
+                    Dim bytes As Byte() = br.ReadBytes(Convert.ToInt32(br.BaseStream.Length))
                     br.Close()
                     ReportDs.Tables(0).Rows(0)("WaterMark") = bytes
                 End If
                 .DataSet = ReportDs
-                strPath = .App_Path & ReportName
-                .ReportPath = strPath
+                .ReportPath = .App_Path & ReportName
 
                 ' All settings are stored in the session before this redirect because the viewer
                 ' page reads them from there.
-                Web.HttpContext.Current.Response.Redirect(String.Format("CrystalViewer.aspx?format={0}&exportOption={1}", "5", "Export"))
+                Web.HttpContext.Current.Response.Redirect(String.Format("CrystalViewer.aspx?format={0}&exportOption={1}", CInt(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat), "Export"))
             Catch ex As Exception
                 Pelravia.UserControls.MessageBox.Show(ex.Message)
             End Try

@@ -90,7 +90,7 @@ Public Class MessageBox : Inherits Page
     Public Shared Sub AddDeleteConfirmation(ByVal control As WebControl, ByVal confirmationMessage As String)
 
         confirmationMessage = JavaScriptHelper.ReplaceEscapeChars(confirmationMessage)
-        Dim url As String = [String].Format("{0}/UserControls/MessageBox.aspx?messageType={1}&text={2}&details={3}", HttpContext.Current.Request.Url.GetLeftPart(UriPartial.Authority), Integer.Parse(CStr(3)), confirmationMessage, "")
+        Dim url As String = [String].Format("{0}/UserControls/MessageBox.aspx?messageType={1}&text={2}&details={3}", HttpContext.Current.Request.Url.GetLeftPart(UriPartial.Authority), CInt(eMessageType.Confirm), confirmationMessage, "")
 
         Dim dialogFeatures As String = "status:no;dialogWidth:370px;dialogHeight:150px;dialogHide:true;help:no;scroll:no"
         Dim sBld As New System.Text.StringBuilder()

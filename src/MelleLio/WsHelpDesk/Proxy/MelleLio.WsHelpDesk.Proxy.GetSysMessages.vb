@@ -1,7 +1,5 @@
 Namespace MelleLio.WsHelpDesk.Proxy
 
-#Region "*[GetSysMessages]Class"
-
     ''' <summary>
     ''' With IsWrapped, the body is one element named by WrapperName in WrapperNamespace. Both must
     ''' match the service's operation, or the service cannot match the message. This request has no
@@ -40,10 +38,6 @@ Namespace MelleLio.WsHelpDesk.Proxy
             Me.GetSysMessagesResult = GetSysMessagesResult
         End Sub
     End Class
-
-#End Region
-
-#Region "*[GetAccountBasicDetails]Class"
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -96,10 +90,6 @@ Namespace MelleLio.WsHelpDesk.Proxy
         End Sub
     End Class
 
-#End Region
-
-#Region "*[GetMenus]Class"
-
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
@@ -144,10 +134,6 @@ Namespace MelleLio.WsHelpDesk.Proxy
             Me.GetMenusResult = GetMenusResult
         End Sub
     End Class
-
-#End Region
-
-#Region "*[GetMenusByLoginUser]Class"
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -199,10 +185,6 @@ Namespace MelleLio.WsHelpDesk.Proxy
         End Sub
     End Class
 
-#End Region
-
-#Region "*[GetModuleName]Class"
-
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
@@ -244,10 +226,6 @@ Namespace MelleLio.WsHelpDesk.Proxy
         End Sub
     End Class
 
-#End Region
-
-#Region "*[GetClientEmailConfig]Class"
-
     ''' <summary>
     ''' Like GetSysMessagesRequest, this carries no parameters, only the empty wrapper element.
     ''' </summary>
@@ -261,7 +239,5 @@ Namespace MelleLio.WsHelpDesk.Proxy
             MyBase.New
         End Sub
     End Class
-
-#End Region
 
 End Namespace

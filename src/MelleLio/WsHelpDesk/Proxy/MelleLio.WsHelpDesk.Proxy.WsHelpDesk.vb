@@ -1,7 +1,5 @@
 Namespace MelleLio.WsHelpDesk.Proxy
 
-#Region "*[AuthenticationClient]Methods"
-
     ''' <summary>
     ''' Client for the authentication contract. Most operations appear twice: a message-level method
     ''' implementing the interface, and a typed overload that fills the request and unpacks the
@@ -467,5 +465,4 @@ Namespace MelleLio.WsHelpDesk.Proxy
         End Function
     End Class
 
-#End Region
 End Namespace
